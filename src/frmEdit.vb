@@ -94,7 +94,7 @@ Public Class frmEdit
     ''' button uses the same dialog but starts in My Pictures.
     ''' </summary>
     Private Sub cmdSelectGenericLogo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSelectGenericLogo.Click
-        ofdImage.InitialDirectory = Application.StartupPath & "\Generic Logos"
+        ofdImage.InitialDirectory = IO.Path.Combine(Application.StartupPath, "Generic Logos")
         If ofdImage.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             txtLogoPath.Text = ofdImage.FileName
             ShowLogo()
