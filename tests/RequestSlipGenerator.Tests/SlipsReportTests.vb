@@ -58,6 +58,17 @@ Public Class SlipsReportTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub RowsThatFillThePageExactlyStayOnItDespiteSingleRounding()
+        settings.PageMarginTop = 0.5 : settings.PageMarginBottom = 0.5
+        settings.RowCount = 7
+
+        Dim document As SectionDocument = RunSlips()
+
+        Assert.Single(document.Pages)
+        Assert.Equal(14, Named(document.Pages(0), "txtTitle").Count)
+    End Sub
+
     <Theory>
     <InlineData(1, ShapeType.Rectangle, "Black", LineStyle.Solid)>
     <InlineData(2, ShapeType.RoundRect, "Black", LineStyle.Solid)>
