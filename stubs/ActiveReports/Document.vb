@@ -37,13 +37,11 @@ Namespace GrapeCity.ActiveReports.Document
         Public Sub Print(ByVal showPrintDialog As Boolean, ByVal showPrintProgressDialog As Boolean)
             If Pages.Count = 0 Then Return
             Using printDocument As New PrintDocument
-                Dim size As New PaperSize("Custom", CInt(Pages(0).Width * 100), CInt(Pages(0).Height * 100))
-                printDocument.DefaultPageSettings.PaperSize = size
+                printDocument.DefaultPageSettings.PaperSize = New PaperSize("Custom", CInt(Pages(0).Width * 100), CInt(Pages(0).Height * 100))
                 If showPrintDialog Then
                     Using dialog As New PrintDialog With {.Document = printDocument}
                         If dialog.ShowDialog() <> DialogResult.OK Then Return
                     End Using
-                    printDocument.DefaultPageSettings.PaperSize = size
                 End If
                 If showPrintProgressDialog Then
                     printDocument.PrintController = New PrintControllerWithStatusDialog(New StandardPrintController)
