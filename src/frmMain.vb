@@ -17,6 +17,7 @@ Public Class frmMain
     Private Sub mnuGenerate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuGenerate.Click
         Using dialog As New frmEdit
             If dialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+                My.Settings.Save()
                 ShowSlips()
             End If
         End Using

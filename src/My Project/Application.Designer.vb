@@ -5,7 +5,8 @@ Namespace My
 
     ''' <summary>
     ''' The Visual Basic application framework starts the program with frmMain and ends it when
-    ''' frmMain closes; SaveMySettingsOnExit then saves My.Settings to the user's config.
+    ''' frmMain closes. My.Settings are saved to the user's config by frmMain when Generate / Edit
+    ''' Slips returns OK, not on exit: Mono writes settings still at their defaults as empty.
     ''' </summary>
     Partial Friend Class MyApplication
 
@@ -14,7 +15,7 @@ Namespace My
             MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
             Me.IsSingleInstance = False
             Me.EnableVisualStyles = True
-            Me.SaveMySettingsOnExit = True
+            Me.SaveMySettingsOnExit = False
             Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
         End Sub
 

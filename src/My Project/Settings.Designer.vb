@@ -4,9 +4,9 @@ Option Explicit On
 Namespace My
 
     ''' <summary>
-    ''' The user-scoped settings that the report and the edit dialog read and write. They are saved
-    ''' to the user's config when the program closes (SaveMySettingsOnExit) and read back at the
-    ''' next start; a setting never saved has the default given here.
+    ''' The user-scoped settings that the report and the edit dialog read and write. frmMain saves
+    ''' them to the user's config when Generate / Edit Slips returns OK, and they are read back at
+    ''' the next start; a setting never saved has the default given here.
     ''' </summary>
     <Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute(),  _
      Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
