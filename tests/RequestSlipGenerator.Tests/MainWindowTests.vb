@@ -16,7 +16,6 @@ Public Class MainWindowTests
         For Each file As String In UserConfigs().Keys
             If configsBefore.ContainsKey(file) Then IO.File.WriteAllBytes(file, configsBefore(file)) Else IO.File.Delete(file)
         Next
-        settings.Reload()
     End Sub
 
     Private Shared Function SlipCount(ByVal main As frmMain) As Integer
