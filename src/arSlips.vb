@@ -142,7 +142,7 @@ Public Class arSlips
                 shapeBorder.Style = GrapeCity.ActiveReports.SectionReportModel.ShapeType.Rectangle
                 shapeBorder.LineColor = Color.Black
                 shapeBorder.LineStyle = 1
-            Case 2 'gray
+            Case 2 'rounded
                 shapeBorder.Visible = True
                 shapeBorder.Style = GrapeCity.ActiveReports.SectionReportModel.ShapeType.RoundRect
                 shapeBorder.LineColor = Color.Black

@@ -136,15 +136,16 @@ Public Class frmEdit
         Dim cellwidth As Integer = Int(panelSTFpreview.Width / columns)
         ' Drawing goes straight to the screen through CreateGraphics, so the grid is redrawn on
         ' every scroll and whenever the Layout tab is selected.
-        panelSTFpreview.CreateGraphics.Clear(Color.White)
-        Dim pen As New Pen(Color.DarkGray, 1)
-        Dim i As Integer
-        For i = 1 To pages - 1
-            panelSTFpreview.CreateGraphics.DrawLine(pen, 0, i * cellheight, panelSTFpreview.Width, i * cellheight)
-        Next
-        For i = 1 To columns - 1
-            panelSTFpreview.CreateGraphics.DrawLine(pen, i * cellwidth, 0, i * cellwidth, panelSTFpreview.Height)
-        Next
+        Using g As Graphics = panelSTFpreview.CreateGraphics, pen As New Pen(Color.DarkGray, 1)
+            g.Clear(Color.White)
+            Dim i As Integer
+            For i = 1 To pages - 1
+                g.DrawLine(pen, 0, i * cellheight, panelSTFpreview.Width, i * cellheight)
+            Next
+            For i = 1 To columns - 1
+                g.DrawLine(pen, i * cellwidth, 0, i * cellwidth, panelSTFpreview.Height)
+            Next
+        End Using
         lblSPP.Text = (pages * columns).ToString
     End Sub
     Private Sub tcMain_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tcMain.SelectedIndexChanged
