@@ -65,12 +65,13 @@ Namespace GrapeCity.ActiveReports
                 RaiseEvent FetchData(Me, args)
                 If args.EOF Then Exit Do
                 Dim margins As Margins = PageSettings.Margins
+                Dim columns As Integer = Math.Max(1, section.ColumnCount)
                 ' A thousandth of an inch allows for Single rounding of rows that fill the page exactly.
                 If y > 0 AndAlso y + section.Height > PageSettings.PaperHeight - margins.Top - margins.Bottom + 0.001 Then
                     column += 1
                     y = 0
                 End If
-                If page Is Nothing OrElse column >= Math.Max(1, section.ColumnCount) Then
+                If page Is Nothing OrElse column >= columns Then
                     page = New Page(PageSettings.PaperWidth, PageSettings.PaperHeight)
                     Document.Pages.Add(page)
                     RaiseEvent PageStart(Me, EventArgs.Empty)
@@ -78,7 +79,6 @@ Namespace GrapeCity.ActiveReports
                     y = 0
                 End If
                 section.Process()
-                Dim columns As Integer = Math.Max(1, section.ColumnCount)
                 Dim columnWidth As Single = (PrintWidth - (columns - 1) * section.ColumnSpacing) / columns
                 Dim x As Single = margins.Left + column * (columnWidth + section.ColumnSpacing)
                 For Each control As ARControl In section.Controls
