@@ -24,7 +24,7 @@ Public Class arSlips
 
 
 
-    Private Sub arSong_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
+    Private Sub arSlips_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Me.PageSettings.PaperWidth = My.Settings.PageSizeWidth
         Me.PageSettings.PaperHeight = My.Settings.PageSizeHeight
         Me.PageSettings.Gutter = 0
@@ -158,7 +158,7 @@ Public Class arSlips
     ''' <summary>
     ''' Applies the left and right margins from the settings again at the start of every page.
     ''' </summary>
-    Private Sub arBook_PageStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.PageStart
+    Private Sub arSlips_PageStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.PageStart
         Me.PageSettings.Margins.Left = My.Settings.PageMarginLeft
         Me.PageSettings.Margins.Right = My.Settings.PageMarginRight
     End Sub
