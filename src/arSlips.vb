@@ -141,17 +141,17 @@ Public Class arSlips
                 shapeBorder.Visible = True
                 shapeBorder.Style = GrapeCity.ActiveReports.SectionReportModel.ShapeType.Rectangle
                 shapeBorder.LineColor = Color.Black
-                shapeBorder.LineStyle = 1
+                shapeBorder.LineStyle = GrapeCity.ActiveReports.SectionReportModel.LineStyle.Solid
             Case 2 'rounded
                 shapeBorder.Visible = True
                 shapeBorder.Style = GrapeCity.ActiveReports.SectionReportModel.ShapeType.RoundRect
                 shapeBorder.LineColor = Color.Black
-                shapeBorder.LineStyle = 1
-            Case 3 'dotted
+                shapeBorder.LineStyle = GrapeCity.ActiveReports.SectionReportModel.LineStyle.Solid
+            Case 3 'gray dash
                 shapeBorder.Visible = True
                 shapeBorder.Style = GrapeCity.ActiveReports.SectionReportModel.ShapeType.Rectangle
                 shapeBorder.LineColor = Color.Silver
-                shapeBorder.LineStyle = 2
+                shapeBorder.LineStyle = GrapeCity.ActiveReports.SectionReportModel.LineStyle.Dash
         End Select
     End Sub
 
