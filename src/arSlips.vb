@@ -55,7 +55,7 @@ Public Class arSlips
             ' 2.4333 in per slip.
             SlipWidth = (Me.PrintWidth - (My.Settings.ColumnCount - 1) * Me.Detail.ColumnSpacing) / My.Settings.ColumnCount
         Else
-            SlipWidth = Me.PrintWidth()
+            SlipWidth = Me.PrintWidth
         End If
 
         LM = 0
