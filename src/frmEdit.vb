@@ -123,30 +123,29 @@ Public Class frmEdit
     End Sub
 
     ''' <summary>
-    ''' Draws a grid on the preview panel and shows the slip count. Here "pages" holds the row
-    ''' count. For 5 rows and 3 columns on the 200 by 259 panel, cellheight is Int(259/5)=51 and
-    ''' cellwidth is Int(200/3)=66. That gives rows at 51, 102, 153 and 204, columns at 66 and 132,
-    ''' and a label of 15.
+    ''' Draws a grid on the preview panel and shows the slip count. For 5 rows and 3 columns on the
+    ''' 200 by 259 panel, cellheight is Int(259/5)=51 and cellwidth is Int(200/3)=66. That gives
+    ''' rows at 51, 102, 153 and 204, columns at 66 and 132, and a label of 15.
     ''' </summary>
     Private Sub LayoutPreview()
-        'Gui for showing slips pre page
-        Dim pages As Integer = trackbarRows.Value
+        'Gui for showing slips per page
+        Dim rows As Integer = trackbarRows.Value
         Dim columns As Integer = trackbarColumns.Value
-        Dim cellheight As Integer = Int(panelSTFpreview.Height / pages)
+        Dim cellheight As Integer = Int(panelSTFpreview.Height / rows)
         Dim cellwidth As Integer = Int(panelSTFpreview.Width / columns)
         ' Drawing goes straight to the screen through CreateGraphics, so the grid is redrawn on
         ' every scroll and whenever the Layout tab is selected.
         Using g As Graphics = panelSTFpreview.CreateGraphics, pen As New Pen(Color.DarkGray, 1)
             g.Clear(Color.White)
             Dim i As Integer
-            For i = 1 To pages - 1
+            For i = 1 To rows - 1
                 g.DrawLine(pen, 0, i * cellheight, panelSTFpreview.Width, i * cellheight)
             Next
             For i = 1 To columns - 1
                 g.DrawLine(pen, i * cellwidth, 0, i * cellwidth, panelSTFpreview.Height)
             Next
         End Using
-        lblSPP.Text = (pages * columns).ToString
+        lblSPP.Text = (rows * columns).ToString
     End Sub
     Private Sub tcMain_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tcMain.SelectedIndexChanged
         ' Index 1 is tpLayout, the second page added to tcMain.
