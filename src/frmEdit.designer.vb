@@ -65,7 +65,7 @@ Partial Class frmEdit
         Me.trackbarColumns = New System.Windows.Forms.TrackBar()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.panelSTFpreview = New System.Windows.Forms.Panel()
+        Me.panelLayoutPreview = New System.Windows.Forms.Panel()
         Me.tpPage = New System.Windows.Forms.TabPage()
         Me.GroupBox5 = New System.Windows.Forms.GroupBox()
         Me.Label23 = New System.Windows.Forms.Label()
@@ -470,7 +470,7 @@ Partial Class frmEdit
         Me.tpLayout.Controls.Add(Me.trackbarColumns)
         Me.tpLayout.Controls.Add(Me.Label2)
         Me.tpLayout.Controls.Add(Me.Label1)
-        Me.tpLayout.Controls.Add(Me.panelSTFpreview)
+        Me.tpLayout.Controls.Add(Me.panelLayoutPreview)
         Me.tpLayout.Location = New System.Drawing.Point(4, 22)
         Me.tpLayout.Name = "tpLayout"
         Me.tpLayout.Padding = New System.Windows.Forms.Padding(3)
@@ -538,15 +538,15 @@ Partial Class frmEdit
         Me.Label1.TabIndex = 3
         Me.Label1.Text = "Columns"
         '
-        'panelSTFpreview
+        'panelLayoutPreview
         '
-        Me.panelSTFpreview.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.panelSTFpreview.BackColor = System.Drawing.Color.White
-        Me.panelSTFpreview.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.panelSTFpreview.Location = New System.Drawing.Point(148, 60)
-        Me.panelSTFpreview.Name = "panelSTFpreview"
-        Me.panelSTFpreview.Size = New System.Drawing.Size(200, 259)
-        Me.panelSTFpreview.TabIndex = 2
+        Me.panelLayoutPreview.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.panelLayoutPreview.BackColor = System.Drawing.Color.White
+        Me.panelLayoutPreview.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.panelLayoutPreview.Location = New System.Drawing.Point(148, 60)
+        Me.panelLayoutPreview.Name = "panelLayoutPreview"
+        Me.panelLayoutPreview.Size = New System.Drawing.Size(200, 259)
+        Me.panelLayoutPreview.TabIndex = 2
         '
         'tpPage
         '
@@ -790,7 +790,7 @@ Partial Class frmEdit
     Friend WithEvents Label19 As System.Windows.Forms.Label
     Friend WithEvents txtPageMarginTop As System.Windows.Forms.TextBox
     Friend WithEvents cmdRestorePageDefaults As System.Windows.Forms.Button
-    Friend WithEvents panelSTFpreview As System.Windows.Forms.Panel
+    Friend WithEvents panelLayoutPreview As System.Windows.Forms.Panel
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents trackbarRows As System.Windows.Forms.TrackBar

@@ -131,18 +131,18 @@ Public Class frmEdit
         'Gui for showing slips per page
         Dim rows As Integer = trackbarRows.Value
         Dim columns As Integer = trackbarColumns.Value
-        Dim cellheight As Integer = Int(panelSTFpreview.Height / rows)
-        Dim cellwidth As Integer = Int(panelSTFpreview.Width / columns)
+        Dim cellheight As Integer = Int(panelLayoutPreview.Height / rows)
+        Dim cellwidth As Integer = Int(panelLayoutPreview.Width / columns)
         ' Drawing goes straight to the screen through CreateGraphics, so the grid is redrawn on
         ' every scroll and whenever the Layout tab is selected.
-        Using g As Graphics = panelSTFpreview.CreateGraphics, pen As New Pen(Color.DarkGray, 1)
+        Using g As Graphics = panelLayoutPreview.CreateGraphics, pen As New Pen(Color.DarkGray, 1)
             g.Clear(Color.White)
             Dim i As Integer
             For i = 1 To rows - 1
-                g.DrawLine(pen, 0, i * cellheight, panelSTFpreview.Width, i * cellheight)
+                g.DrawLine(pen, 0, i * cellheight, panelLayoutPreview.Width, i * cellheight)
             Next
             For i = 1 To columns - 1
-                g.DrawLine(pen, i * cellwidth, 0, i * cellwidth, panelSTFpreview.Height)
+                g.DrawLine(pen, i * cellwidth, 0, i * cellwidth, panelLayoutPreview.Height)
             Next
         End Using
         lblSPP.Text = (rows * columns).ToString
