@@ -27,18 +27,13 @@ Public Class MainWindowTests
     ''' 3 columns, 5 rows and the title "Saved title", then clicks OK or Cancel.
     ''' </summary>
     Private Shared Sub AnswerEditDialog(ByVal ok As Boolean)
-        Dim timer As New Windows.Forms.Timer With {.Interval = 50}
-        AddHandler timer.Tick,
-            Sub()
-                Dim dialog As frmEdit = Windows.Forms.Application.OpenForms.OfType(Of frmEdit)().FirstOrDefault()
-                If dialog Is Nothing Then Return
-                timer.Dispose()
+        AnswerNextDialog(Of frmEdit)(
+            Sub(dialog)
                 dialog.trackbarColumns.Value = 3
                 dialog.trackbarRows.Value = 5
                 dialog.txtTitle.Text = "Saved title"
                 If ok Then dialog.cmdOK.PerformClick() Else dialog.cmdCancel.PerformClick()
-            End Sub
-        timer.Start()
+            End Sub)
     End Sub
 
     <Fact>
