@@ -131,4 +131,15 @@ Public Class EditDialogTests
             Assert.Equal("Version " & CType(version(0), Reflection.AssemblyInformationalVersionAttribute).InformationalVersion, about.lblVersion.Text)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub AboutOkFromTheMainMenuLeavesTheMainWindowEnabled()
+        Using main As New frmMain
+            main.Show()
+
+            AnswerNextDialog(Of frmAbout)(Sub(about) about.cmdOK.PerformClick())
+            main.mnuAbout.PerformClick()
+            Assert.True(main.Enabled)
+        End Using
+    End Sub
 End Class
